@@ -32,29 +32,15 @@ Public Class formMashinhesabTests
         Return message
     End Function
 
-    <Fact>
-    Public Sub SumShowsTotal()
-        Assert.Equal("حاصل:12", Click("Button1", "7", "5"))
-    End Sub
-
-    <Fact>
-    Public Sub DifferenceShowsFirstLessSecond()
-        Assert.Equal("حاصل:2", Click("Button3", "7", "5"))
-    End Sub
-
-    <Fact>
-    Public Sub ProductShowsProduct()
-        Assert.Equal("حاصل:35", Click("Button2", "7", "5"))
-    End Sub
-
-    <Fact>
-    Public Sub DivideRoundsHalfToEven()
-        Assert.Equal("حاصل:4", Click("Button4", "7", "2"))
-    End Sub
-
-    <Fact>
-    Public Sub EmptyFieldIsReadAsZero()
-        Assert.Equal("حاصل:5", Click("Button1", "", "5"))
+    ' Sum, difference, product, quotient rounded half to even, and an empty field read as 0.
+    <Theory>
+    <InlineData("Button1", "7", "5", "حاصل:12")>
+    <InlineData("Button3", "7", "5", "حاصل:2")>
+    <InlineData("Button2", "7", "5", "حاصل:35")>
+    <InlineData("Button4", "7", "2", "حاصل:4")>
+    <InlineData("Button1", "", "5", "حاصل:5")>
+    Public Sub ButtonShowsResult(button As String, first As String, second As String, expected As String)
+        Assert.Equal(expected, Click(button, first, second))
     End Sub
 
     <Fact>

@@ -6,8 +6,8 @@ Public Class formMashinhesab
         k = Val(InputBox("عدد اول را وارد کنید", "ورودی"))
         Dim j As Integer
         j = Val(InputBox("عدد دوم را وارد کنید", "ورودی"))
-        Dim t As Integer
-        t = k * j
+        Dim t As Long
+        t = CLng(k) * j
         MsgBox("حاصل:" & t)
     End Sub
 
@@ -28,8 +28,11 @@ Public Class formMashinhesab
         j = Val(InputBox("عدد دوم را وارد کنید", "ورودی"))
         Dim t As Integer
         ' / divides as Double and the Integer assignment rounds half to even: 7/2 gives 4, 5/2
-        ' gives 2. A zero second number gives Infinity or NaN, which cannot convert to Integer and
-        ' throws.
+        ' gives 2. A zero second number would give Infinity or NaN, which cannot convert to Integer.
+        If j = 0 Then
+            MsgBox("تقسیم بر صفر ممکن نیست")
+            Exit Sub
+        End If
         t = k / j
         MsgBox("حاصل:" & t)
     End Sub

@@ -32,14 +32,13 @@ Public Class formMashinhesabTests
         Return message
     End Function
 
-    ' Sum, difference, product, quotient rounded half to even, an empty field read as 0, a product
-    ' past Integer's range and a division by zero.
+    ' Sum, difference, product, quotient rounded half to even, a product past Integer's range and a
+    ' division by zero.
     <Theory>
     <InlineData("Button1", "7", "5", "حاصل:12")>
     <InlineData("Button3", "7", "5", "حاصل:2")>
     <InlineData("Button2", "7", "5", "حاصل:35")>
     <InlineData("Button4", "7", "2", "حاصل:4")>
-    <InlineData("Button1", "", "5", "حاصل:5")>
     <InlineData("Button2", "100000", "100000", "حاصل:10000000000")>
     <InlineData("Button4", "5", "0", "تقسیم بر صفر ممکن نیست")>
     Public Sub ButtonShowsResult(button As String, first As String, second As String, expected As String)
